@@ -1,0 +1,275 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace ASP
+Partial Public Class passwords_shared_addpasswordlist_aspx
+    Inherits Global.passwords_Shared_addpasswordlist
+
+    '''<summary>
+    '''__BuildControlCustomizeFieldsPage method.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function __BuildControlCustomizeFieldsPage() As Global.Telerik.Web.UI.RadPageView
+        Dim __ctrl As Global.Telerik.Web.UI.RadPageView
+        Dim __parser As Global.System.Web.UI.IParserAccessor
+        
+        __ctrl = New Global.Telerik.Web.UI.RadPageView
+        Me.CustomizeFieldsPage = __ctrl
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "CustomizeFieldsPage"
+        __parser = CType(__ctrl,Global.System.Web.UI.IParserAccessor)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(38168, 933, True))
+        __parser.AddParsedSubObject(Me.__BuildControlTitleCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;Title</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlTitleRequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td class=""alternateRow"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlUserNameCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;User Name</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlUserNameRequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>"))
+        __parser.AddParsedSubObject(Me.__BuildControlDescriptionCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;Description</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlDescriptionRequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td class=""alternateRow"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlAccountTypeCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;Account Type</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlAccountTypeRequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>"))
+        __parser.AddParsedSubObject(Me.__BuildControlURLCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;URL</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlURLRequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td class=""alternateRow"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;Password</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordRequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>"))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordStrengthCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;Password Strength</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordStrengthRequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td class=""alternateRow"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlExpiryDateCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;Expiry Date</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlExpiryDateRequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td>"))
+        __parser.AddParsedSubObject(Me.__BuildControlNotesCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;Notes</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlNotesRequiredCheckBox)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(39101, 1450, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField1CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField1Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField1Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("                                        " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField1RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField1EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField1FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField1Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField1Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField1Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(40551, 311, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField2CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField2Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField2Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("   " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField2RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField2EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                 <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField2FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField2Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField2Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField2Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(40862, 290, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField3CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField3Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField3Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField3RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField3EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField3FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField3Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField3Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField3Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(41152, 311, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField4CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField4Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField4Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField4RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField4EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField4FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField4Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField4Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField4Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(41463, 290, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField5CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField5Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField5Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(" " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField5RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField5EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField5FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField5Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField5Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField5Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(41753, 311, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField6CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField6Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField6Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("   " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField6RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField6EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField6FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField6Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField6Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField6Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(42064, 290, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField7CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField7Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField7Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("   " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField7RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField7EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField7FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField7Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField7Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField7Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(42354, 311, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField8CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField8Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField8Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("   " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField8RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField8EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField8FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField8Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField8Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField8Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(42665, 290, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField9CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField9Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField9Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("   " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField9RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField9EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField9FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField9Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField9Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField9Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(42955, 312, True))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField10CheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("&nbsp;</div>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField10Label)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField10Textbox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("   " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField10RequiredCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"" style=""text-align: center;"">"))
+        __parser.AddParsedSubObject(Me.__BuildControlGenericField10EncryptCheckBox)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl("</td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                <td class=""alternateRow"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlGenField10FieldType)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlPasswordField10Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlSelectField10Settings)
+        __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                    "))
+        __parser.AddParsedSubObject(Me.__BuildControlRadioField10Settings)
+        __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(43267, 1203, True))
+        Return __ctrl
+    End Function
+    
+    '''<summary>
+    '''__BuildControl__control413 method.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function __BuildControl__control413() As Global.Telerik.Web.UI.EditorCssFile
+        Dim __ctrl As Global.Telerik.Web.UI.EditorCssFile
+        
+        __ctrl = New Global.Telerik.Web.UI.EditorCssFile
+        __ctrl.Value = "~/App_Themes/EditorContentArea.css"
+        Return __ctrl
+    End Function
+    
+    '''<summary>
+    '''__BuildControl__control412 method.
+    '''</summary>
+    '''<remarks>
+    '''Auto-generated method.
+    '''</remarks>
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub __BuildControl__control412(ByVal __ctrl As Global.Telerik.Web.UI.EditorCssFileCollection)
+        Dim subObject As Global.Telerik.Web.UI.EditorCssFile
+        
+        subObject = Me.__BuildControl__control413
+        __ctrl.Add(subObject)
+    End Sub
+    
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Partial Public Class passwords_Shared_addpasswordlist
+    Inherits System.Web.UI.Page
+
+End Class
