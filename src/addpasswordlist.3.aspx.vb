@@ -461,7 +461,7 @@ Partial Class passwords_Shared_addpasswordlist
         ' Standard columns go first in fixed order (user name, description, account type, URL,
         ' password, password strength, expiry date, notes), followed by generic fields 1 to 10.
         ' Swapping any two arguments stores one column's settings under another.
-        PasswordList.UpdatePasswordListColumnsSettings(CInt(PasswordListID), userNameColumnSettings, descriptionColumnSettings, accountTypeColumnSettings, urlColumnSettings, passwordColumnSettings, passwordStrengthColumnSettings, expeiryDateColumnSettings, notesColumnSettings, genericField1Settings, genericField2Settings, genericField3Settings, genericField4Settings, genericField5Settings, genericField6Settings, genericField7Settings, genericField8Settings, genericField9Settings, genericField10Settings)
+        Passwordstate.PasswordList.UpdatePasswordListColumnsSettings(CInt(PasswordListID), userNameColumnSettings, descriptionColumnSettings, accountTypeColumnSettings, urlColumnSettings, passwordColumnSettings, passwordStrengthColumnSettings, expeiryDateColumnSettings, notesColumnSettings, genericField1Settings, genericField2Settings, genericField3Settings, genericField4Settings, genericField5Settings, genericField6Settings, genericField7Settings, genericField8Settings, genericField9Settings, genericField10Settings)
 
     End Sub
 

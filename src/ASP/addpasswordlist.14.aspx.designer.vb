@@ -2,16 +2,6 @@ Namespace ASP
 Partial Public Class passwords_shared_addpasswordlist_aspx
     Inherits Global.passwords_Shared_addpasswordlist
 
-    Protected WithEvents PasswordField10Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    Protected WithEvents SelectField10Values As Global.System.Web.UI.WebControls.TextBox
-
-    Protected WithEvents SelectField10Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
-    Protected WithEvents RadioField10Values As Global.System.Web.UI.WebControls.TextBox
-
-    Protected WithEvents RadioField10Settings As Global.System.Web.UI.HtmlControls.HtmlGenericControl
-
     <Global.System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlGenField10PasswordGenerator() As Global.Telerik.Web.UI.RadComboBox
         Dim ctrl As Global.Telerik.Web.UI.RadComboBox = New Global.Telerik.Web.UI.RadComboBox()

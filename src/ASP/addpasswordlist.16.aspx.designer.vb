@@ -485,7 +485,6 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
         Me.SetStringResourcePointer(passwords_shared_addpasswordlist_aspx.__stringResource, 0)
         Me.__BuildControlTree(Me)
         Me.AddWrappedFileDependencies(passwords_shared_addpasswordlist_aspx.__fileDependencies)
-        Me.ValidateRequestMode = ValidateRequestMode.Disabled
     End Sub
 
     <Global.System.Diagnostics.DebuggerNonUserCode()> _

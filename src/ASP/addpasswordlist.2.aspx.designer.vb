@@ -8,69 +8,6 @@ Namespace ASP
 Partial Public Class passwords_shared_addpasswordlist_aspx
     Inherits Global.passwords_Shared_addpasswordlist
 
-    '''<summary>
-    '''Label5 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Label5 As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''Image6 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Image6 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''PasswordStrengthImage control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents PasswordStrengthImage As Global.System.Web.UI.WebControls.ImageButton
-
-    '''<summary>
-    '''Label6 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Label6 As Global.System.Web.UI.WebControls.Label
-
-    '''<summary>
-    '''Image7 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Image7 As Global.System.Web.UI.WebControls.Image
-
-    '''<summary>
-    '''GeneratePasswordButton control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents GeneratePasswordButton As Global.System.Web.UI.WebControls.ImageButton
-
-    '''<summary>
-    '''Label7 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Label7 As Global.System.Web.UI.WebControls.Label
-
     <System.Diagnostics.DebuggerNonUserCode()>
     Private Function __BuildControlNodeImagePanel() As Global.Telerik.Web.UI.RadAjaxPanel
         Dim ctrl As New Global.Telerik.Web.UI.RadAjaxPanel()

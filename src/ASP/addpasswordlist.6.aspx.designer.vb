@@ -29,15 +29,6 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
         Return ctrl
     End Function
 
-    '''<summary>
-    '''Image17 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents Image17 As Global.System.Web.UI.WebControls.Image
-
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlImage17() As Global.System.Web.UI.WebControls.Image
         Dim ctrl As Global.System.Web.UI.WebControls.Image
@@ -53,15 +44,6 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
 
         Return ctrl
     End Function
-
-    '''<summary>
-    '''PropPermissionsDiv2 control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents PropPermissionsDiv2 As Global.System.Web.UI.HtmlControls.HtmlGenericControl
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlPropPermissionsDiv2() As Global.System.Web.UI.HtmlControls.HtmlGenericControl
@@ -92,15 +74,6 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
         Return ctrl
     End Function
 
-    '''<summary>
-    '''APR_Image control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents APR_Image As Global.System.Web.UI.WebControls.Image
-
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlAPR_Image() As Global.System.Web.UI.WebControls.Image
         Dim ctrl As Global.System.Web.UI.WebControls.Image
@@ -120,15 +93,6 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
         Return ctrl
     End Function
 
-    '''<summary>
-    '''APR_Label control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents APR_Label As Global.System.Web.UI.WebControls.Label
-
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlAPR_Label() As Global.System.Web.UI.WebControls.Label
         Dim ctrl As Global.System.Web.UI.WebControls.Label
@@ -144,15 +108,6 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
 
         Return ctrl
     End Function
-
-    '''<summary>
-    '''EnablePasswordResetSchedule control.
-    '''</summary>
-    '''<remarks>
-    '''Auto-generated field.
-    '''To modify move field declaration from designer file to code-behind file.
-    '''</remarks>
-    Protected WithEvents EnablePasswordResetSchedule As Global.System.Web.UI.WebControls.CheckBox
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>
     Private Function __BuildControlEnablePasswordResetSchedule() As Global.System.Web.UI.WebControls.CheckBox
