@@ -29,7 +29,7 @@ Partial Public Class passwords_Shared_addpasswordlist
 
         If APIAllowedIPRanges.Text <> "" Then
 
-            For Each ip As String In APIAllowedIPRanges.Text.Split(ControlChars.Lf)
+            For Each ip As String In APIAllowedIPRanges.Text.Split(ControlChars.Cr, ControlChars.Lf)
 
                 If ip <> "" Then
                     APIAllowedIPs = APIAllowedIPs & ip & ","

@@ -59,7 +59,7 @@ Public Class FormPage
         Next
         For Each m As Match In Regex.Matches(Html, "<textarea ([^>]*)>(.*?)</textarea>", RegexOptions.Singleline)
             Dim a As Dictionary(Of String, String) = Attributes(m.Groups(1).Value)
-            If Not a.ContainsKey("disabled") Then Fields(a("name")) = HttpUtility.HtmlDecode(m.Groups(2).Value)
+            If Not a.ContainsKey("disabled") Then Fields(a("name")) = HttpUtility.HtmlDecode(Regex.Replace(m.Groups(2).Value, "^\r?\n", ""))
         Next
         For Each m As Match In Regex.Matches(Html, "<select ([^>]*)>(.*?)</select>", RegexOptions.Singleline)
             Dim a As Dictionary(Of String, String) = Attributes(m.Groups(1).Value)
