@@ -16,6 +16,13 @@ Public Class SaveTests
         Return Scalar("SELECT Permissions FROM PasswordListPermissions WHERE PasswordListID = @p0 AND UserID = @p1", id, user)
     End Function
 
+    ''' <summary>A new form under the folder, with the list chosen in the copy-settings box.</summary>
+    Private Shared Function CopyOf(ByVal folder As Integer, ByVal id As Integer) As FormPage
+        Dim copy As FormPage = FormPage.Open("NodeID=" & folder & "&private=false")
+        copy.PostBack("CopyPasswordList", New Dictionary(Of String, String) From {{"CopyPasswordList", id.ToString()}})
+        Return copy
+    End Function
+
     Private Shared Function Saved(ByVal query As String, Optional ByVal button As String = "SaveButton", Optional ByVal fields As Dictionary(Of String, String) = Nothing) As FormPage
         Dim page As FormPage = FormPage.Open(query)
         If fields Is Nothing Then fields = New Dictionary(Of String, String)
@@ -48,8 +55,7 @@ Public Class SaveTests
         Assert.Equal("02:30", Column(id, "PasswordResetSchedule"))
         Assert.Equal("false", Column(id, "PrivatePasswordList"))
 
-        Dim copy As FormPage = FormPage.Open("NodeID=" & folder & "&private=false")
-        copy.PostBack("CopyPasswordList", New Dictionary(Of String, String) From {{"CopyPasswordList", id.ToString()}})
+        Dim copy As FormPage = CopyOf(folder, id)
         For Each name As String In {"ImageComboBox", "RadEditor1", "TimeBasedAccessRequired", "HandshakeApprovalRequired", "PasswordGeneratorComboBox", "CodePage", "PreventPasswordReuse", "AuthenticationType", "PreventExpiryDateModification", "SetExpiryDate", "ResetExpiryDate", "ProvideAccessReason", "EnablePasswordResetSchedule", "AG_HourRadComboBox", "AG_MinuteRadComboBox", "AddDaysToExpiryDate", "PasswordResetEnabled", "ForcePasswordGenerator", "HidePasswords", "ShowGuide"}
             Assert.True(copy.Fields.ContainsKey(name) AndAlso copy.Fields(name) = If(settings(name) = "on", "on", settings(name)), name)
         Next
@@ -78,8 +84,7 @@ Public Class SaveTests
         Assert.StartsWith("True;False;;5;", Column(id, "GenericField2_Settings"))
         Assert.EndsWith(";Yes,No;False", Column(id, "GenericField2_Settings"))
 
-        Dim copy As FormPage = FormPage.Open("NodeID=" & folder & "&private=false")
-        copy.PostBack("CopyPasswordList", New Dictionary(Of String, String) From {{"CopyPasswordList", id.ToString()}})
+        Dim copy As FormPage = CopyOf(folder, id)
         Assert.Equal("Colour", copy.Fields("GenericField1Textbox"))
         Assert.Equal("4", copy.Fields("GenField1FieldType"))
         Assert.Equal("Red,Green,Blue", copy.Fields("SelectField1Values"))

@@ -38,7 +38,8 @@ Public Class FormPage
             Next
         End If
         form("__EVENTTARGET") = target
-        Take(client.PostAsync(url, New FormUrlEncodedContent(form)).Result)
+        Dim body As String = String.Join("&", form.Select(Function(f) HttpUtility.UrlEncode(f.Key) & "=" & HttpUtility.UrlEncode(f.Value)))
+        Take(client.PostAsync(url, New StringContent(body, Text.Encoding.UTF8, "application/x-www-form-urlencoded")).Result)
     End Sub
 
     Private Sub Take(ByVal response As HttpResponseMessage)
