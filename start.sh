@@ -43,7 +43,7 @@ nginx -c /tmp/site-nginx.conf
 
 URL="http://127.0.0.1:$PORT/passwords/shared/addpasswordlist.aspx?NodeID=0&private=false"
 for i in $(seq 1 60); do
-    curl -s -o /dev/null "$URL" && break
+    curl -sf -o /dev/null "$URL" && break
     sleep 1
 done
 echo "The Add Password List form: $URL"
