@@ -1,7 +1,5 @@
 ' The application class of the site. Its Session_Start stands in for the sign-in: it loads the
 ' settings of the user that web.config names into the session, as the sign-in would.
-Imports System.Configuration
-Imports System.Web
 
 Namespace ASP
     Public Class global_asax

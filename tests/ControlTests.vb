@@ -1,5 +1,3 @@
-Imports System.Text.RegularExpressions
-
 Public Class ControlTests
 
     Private Shared Function Changes(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)

@@ -1,5 +1,3 @@
-Imports System.Net
-
 Public Class OpenFormTests
 
     <Fact>

@@ -1,6 +1,3 @@
-Imports System.Net
-Imports System.Text.RegularExpressions
-
 Public Class SaveTests
 
     ''' <summary>The ID in the PasswordListSaved(...) start-up script the page answers with.</summary>

@@ -1,5 +1,3 @@
-Imports System.Security.Cryptography
-
 Namespace Passwordstate
 
     Public Class RandomPassword

@@ -1,8 +1,5 @@
 ' Stand-ins for the containers, tabs and AJAX helpers of Telerik UI for ASP.NET AJAX (commercial,
 ' served by no registry): plain HTML, with full postbacks in place of AJAX requests.
-Imports System.Collections.Generic
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 

@@ -1,8 +1,5 @@
 ' Stand-in for the RadComboBox of Telerik UI for ASP.NET AJAX (commercial, served by no registry):
 ' a plain HTML <select> that keeps its items and selection in view state and takes the posted value.
-Imports System.Collections.Generic
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 

@@ -1,8 +1,5 @@
 ' Stand-in for the RadEditor of Telerik UI for ASP.NET AJAX (commercial, served by no registry):
 ' a plain <textarea> whose posted text is the Content.
-Imports System.Collections.Generic
-Imports System.Web.UI
-Imports System.Web.UI.WebControls
 
 Namespace Telerik.Web.UI
 
