@@ -18,7 +18,7 @@ Namespace Passwordstate
 
         ''' <summary>True when the signed-in user holds any permission on the node.</summary>
         Public Shared Function CheckPasswordListRights(ByVal PasswordListID As Integer) As Boolean
-            Return Scalar("SELECT 1 FROM PasswordListPermissions WHERE PasswordListID = @p0 AND UserID = @p1", PasswordListID, UserID) IsNot Nothing
+            Return CheckPasswordListFolderPermission(PasswordListID).Rows.Count > 0
         End Function
 
         Public Shared Function QueryParentFolderSiteID(ByVal PasswordListID As Integer, ByVal IsFolder As Boolean) As String

@@ -74,8 +74,8 @@ Namespace Telerik.Web.UI
 
         Public Property SelectedValue As String
             Get
-                If SelectedItem Is Nothing Then Return ""
-                Return SelectedItem.Value
+                Dim item As RadComboBoxItem = SelectedItem
+                Return If(item Is Nothing, "", item.Value)
             End Get
             Set(ByVal value As String)
                 Dim item As RadComboBoxItem = Items.FindItemByValue(value)
