@@ -102,7 +102,7 @@ CREATE TABLE PasswordLists (
     InheritPermissions boolean NOT NULL DEFAULT false,
     PrivatePasswordList boolean NOT NULL DEFAULT false,
     SiteID integer NOT NULL DEFAULT 0,
-    LinkedTemplateID integer REFERENCES PasswordListTemplates,
+    LinkedTemplateID integer,
     APIKey text NOT NULL DEFAULT '',
     APIFeatures text NOT NULL DEFAULT '',
     APIAllowedIPs text NOT NULL DEFAULT ''

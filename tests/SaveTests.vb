@@ -111,6 +111,14 @@ Public Class SaveTests
         Assert.Equal(template.ToString(), Column(SavedID(page), "LinkedTemplateID"))
     End Sub
 
+    <Fact>
+    Public Sub LinkToTemplateWithNoTemplateChosenStillSavesTheListIntoTheTree()
+        Dim page As FormPage = Saved("NodeID=0&private=false", fields:=New Dictionary(Of String, String) From {{"LinkToTemplate", "on"}})
+        Dim id As Integer = SavedID(page)
+        Assert.Contains("PasswordListSaved(" & id & ", 'True', ", page.Html)
+        Assert.Equal(0, CInt(Scalar("SELECT ParentID FROM TreeViewState WHERE PasswordListID = @p0", id)))
+    End Sub
+
     <Theory>
     <InlineData("CopyPermissionsPasswordList")>
     <InlineData("CopyPermissionsTemplate")>
