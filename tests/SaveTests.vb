@@ -116,7 +116,7 @@ Public Class SaveTests
         Dim page As FormPage = Saved("NodeID=0&private=false", fields:=New Dictionary(Of String, String) From {{"LinkToTemplate", "on"}})
         Dim id As Integer = SavedID(page)
         Assert.Contains("PasswordListSaved(" & id & ", 'True', ", page.Html)
-        Assert.Equal(0, CInt(Scalar("SELECT ParentID FROM TreeViewState WHERE PasswordListID = @p0", id)))
+        Assert.Equal(CObj(0), Scalar("SELECT ParentID FROM TreeViewState WHERE PasswordListID = @p0", id))
     End Sub
 
     <Theory>
