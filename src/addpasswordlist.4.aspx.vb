@@ -41,6 +41,10 @@ Partial Public Class passwords_Shared_addpasswordlist
 
         End If
 
+        If Me.Password.Text = "" Then
+            Me.Password.Text = CStr(Session("CopiedAuthenticationPassword"))
+        End If
+
         If Me.AuthenticationType.SelectedItem.Text <> "Use Separate Password" Then
             Me.Password.Text = ""
         End If

@@ -86,9 +86,9 @@ Partial Class passwords_Shared_addpasswordlist
                 If AuthenticationType.SelectedValue = "1" Then
 
                     AuthPassword.Style("Display") = "block"
-                    ' The stored password is written into the rendered value attribute of the
-                    ' Password control.
-                    Password.Attributes.Add("value", dr("AuthenticationPassword").ToString())
+                    ' The stored password stays on the server, in the session, and is not written
+                    ' into the page; Save uses it when the Password box is left empty.
+                    Session("CopiedAuthenticationPassword") = dr("AuthenticationPassword").ToString()
 
                 Else
 

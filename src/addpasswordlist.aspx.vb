@@ -63,6 +63,7 @@ Partial Class passwords_Shared_addpasswordlist
             Populate_PasswordList_Combos()
             Populate_PasswordListTemplates_Combo()
             AuthPassword.Style("Display") = "none"
+            Session("CopiedAuthenticationPassword") = ""
             AuthenticationPerSession.Enabled = False
             AuthenticationPerSession.Checked = False
             SetExpiryDate.Enabled = False

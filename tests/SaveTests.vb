@@ -34,7 +34,7 @@ Public Class SaveTests
         Dim settings As New Dictionary(Of String, String) From {
             {"Description", "Web servers"}, {"ImageComboBox", "server.png"}, {"RadEditor1", "<p>Guide</p>"}, {"AllowExport", Nothing},
             {"TimeBasedAccessRequired", "on"}, {"HandshakeApprovalRequired", "on"}, {"PasswordGeneratorComboBox", "1"}, {"CodePage", "koi8-u"},
-            {"PreventPasswordReuse", "7"}, {"AuthenticationType", "1"}, {"Password", "secret"}, {"PreventExpiryDateModification", "on"},
+            {"PreventPasswordReuse", "7"}, {"AuthenticationType", "1"}, {"Password", "Kept-4417"}, {"PreventExpiryDateModification", "on"},
             {"SetExpiryDateOption", "on"}, {"SetExpiryDate", "30"}, {"ExpiryDateResetOption", "on"}, {"ResetExpiryDate", "45"},
             {"PreventDragDrop", Nothing}, {"ProvideAccessReason", "on"}, {"EnablePasswordResetSchedule", "on"}, {"AG_HourRadComboBox", "02"},
             {"AG_MinuteRadComboBox", "30"}, {"AddDaysToExpiryDate", "60"}, {"APIKey", "0123456789abcdef0123456789abcdef"},
@@ -58,6 +58,9 @@ Public Class SaveTests
         Next
         Assert.False(copy.Fields.ContainsKey("AllowExport"))
         Assert.False(copy.Fields.ContainsKey("PreventDragDrop"))
+        Assert.DoesNotContain(settings("Password"), copy.Html)
+        copy.PostBack("SaveButton", New Dictionary(Of String, String) From {{"PasswordList", "Copy of " & id}})
+        Assert.Equal(settings("Password"), Column(SavedID(copy), "AuthenticationPassword"))
     End Sub
 
     <Fact>
