@@ -15,10 +15,7 @@ Partial Class passwords_Shared_addpasswordlist
         ' Populate Site Location dropdowns
         Dim siteIDArray(0) As String
         siteIDArray(0) = ""
-        Dim SitesDT As DataTable = Nothing
-        SitesDT = Passwordstate.SiteLocation.QuerySiteLocations(siteIDArray)
-
-        Dim counter As Integer = 0
+        Dim SitesDT As DataTable = Passwordstate.SiteLocation.QuerySiteLocations(siteIDArray)
 
         For Each Row As DataRow In SitesDT.Rows
             If Session("ParentSiteID") = Row("SiteID").ToString() Then
@@ -375,7 +372,7 @@ Partial Class passwords_Shared_addpasswordlist
     ''' box. Every box is given the same items.
     ''' </summary>
     Sub QueryPasswordStrengthPolicies()
-        Dim PasswordStrengthPoliciesDT As New DataTable
+        Dim PasswordStrengthPoliciesDT As DataTable
         Dim passwordStrengthPolicyIDArray(0) As String
         passwordStrengthPolicyIDArray(0) = ""
         PasswordStrengthPoliciesDT = Passwordstate.PasswordStrengthPolicy.QueryPasswordStrengthPolicy(passwordStrengthPolicyIDArray)
@@ -383,7 +380,7 @@ Partial Class passwords_Shared_addpasswordlist
         If PasswordStrengthPoliciesDT.Rows.Count = 0 Then
             ' Stores the page path and method name so the error page can report where the lookup
             ' came back empty.
-            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString()
+            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name
             ' Passing False means the response is not ended here. The rest of this method,
             ' including the default selection and Dispose, still runs, and so does the caller.
             Response.Redirect("/error/recordnotfound.aspx", False)
@@ -420,14 +417,14 @@ Partial Class passwords_Shared_addpasswordlist
     ''' Same pattern as QueryPasswordStrengthPolicies, but no generator is preselected.
     ''' </summary>
     Sub QueryPasswordGenerators()
-        Dim PasswordGeneratorsDT As New DataTable
+        Dim PasswordGeneratorsDT As DataTable
         Dim passwordGeneratorIDArray(0) As String
         passwordGeneratorIDArray(0) = ""
 
         PasswordGeneratorsDT = Passwordstate.PasswordGenerator.QueryPasswordGenerators(passwordGeneratorIDArray)
 
         If PasswordGeneratorsDT.Rows.Count = 0 Then
-            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name.ToString()
+            HttpContext.Current.Session("FunctionCall") = "Page = " & Page.Request.Url.AbsolutePath & ", Method = " & System.Reflection.MethodBase.GetCurrentMethod().Name
             ' As above, the False argument lets processing continue after the redirect is
             ' requested.
             Response.Redirect("/error/recordnotfound.aspx", False)
@@ -501,8 +498,7 @@ Partial Class passwords_Shared_addpasswordlist
             item.ToolTip = dataTable.Rows(i)(myToolTip)
             radComboBox.Items.Add(item)
 
-            ' The only effect is that i goes up by one. The Math.Max result is discarded.
-            Math.Max(System.Threading.Interlocked.Increment(i), i - 1)
+            i += 1
         Loop
 
     End Sub

@@ -137,10 +137,10 @@ Partial Public Class passwords_Shared_addpasswordlist
             ' Close the Add Password List AJAX Window and pass control parameters
             If ButtonPressed = "SaveAddAnother" Then
                 Dim script As String = "PasswordListSaved(" & PasswordListID & ", 'False', '" & AuthenticationTypePL & "', '" & QueryStringParamsPLEncrypted & "');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", script.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", script, True)
             Else
                 Dim script As String = "PasswordListSaved(" & PasswordListID & ", 'True', '" & AuthenticationTypePL & "', '" & QueryStringParamsPLEncrypted & "');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", script.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", script, True)
             End If
 
         Else
@@ -155,10 +155,10 @@ Partial Public Class passwords_Shared_addpasswordlist
             ' Close the Add Password List AJAX Window and pass control parameters
             If ButtonPressed = "SaveAddAnother" Then
                 Dim script As String = "PasswordListSaved(" & PasswordListID & ", 'False', '', '" & QueryStringParamsPLEncrypted & "');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", script.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", script, True)
             Else
                 Dim script As String = "PasswordListSaved(" & PasswordListID & ", 'True', '', '" & QueryStringParamsPLEncrypted & "');"
-                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", script.ToString(), True)
+                ScriptManager.RegisterStartupScript(Me, Me.GetType(), "CloseWindow", script, True)
             End If
 
         End If
@@ -187,18 +187,18 @@ Partial Public Class passwords_Shared_addpasswordlist
 
                 Dim rcb As New RadComboBoxItem
 
-                rcb.Text = FI.Name.ToString.ToLower
-                rcb.Value = FI.Name.ToString.ToLower
+                rcb.Text = FI.Name.ToLower
+                rcb.Value = FI.Name.ToLower
 
-                If strImageFileName.ToString.ToLower = FI.Name.ToString.ToLower Then
+                If strImageFileName.ToLower = FI.Name.ToLower Then
                     rcb.Selected = True
-                    NodeImage.ImageUrl = "/images/LookupImages/" & FI.Name.ToString.ToLower
+                    NodeImage.ImageUrl = "/images/LookupImages/" & FI.Name.ToLower
                     ImageFound = True
                 Else
                     rcb.Selected = False
                 End If
 
-                rcb.ImageUrl = "/images/LookupImages/" & FI.Name.ToString.ToLower
+                rcb.ImageUrl = "/images/LookupImages/" & FI.Name.ToLower
 
                 ImageComboBox.Items.Insert(i, rcb)
                 i = i + 1
@@ -233,7 +233,7 @@ Partial Public Class passwords_Shared_addpasswordlist
         HandshakeApprovalRequired.Enabled = True
         CopyPasswordList.SelectedValue = 0
 
-        If CopyTemplate.SelectedValue.ToString <> "0" Then
+        If CopyTemplate.SelectedValue <> "0" Then
 
             QueryPasswordListDetails("", CopyTemplate.SelectedValue)
             ApplyPasswordListColumnSettings("", CopyTemplate.SelectedValue)
@@ -318,7 +318,7 @@ Partial Public Class passwords_Shared_addpasswordlist
         HandshakeApprovalRequired.Enabled = True
         CopyTemplate.SelectedValue = 0
 
-        If CopyPasswordList.SelectedValue.ToString <> "0" Then
+        If CopyPasswordList.SelectedValue <> "0" Then
 
             QueryPasswordListDetails(CopyPasswordList.SelectedValue, "")
             ApplyPasswordListColumnSettings(CopyPasswordList.SelectedValue, "")

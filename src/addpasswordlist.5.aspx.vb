@@ -16,7 +16,7 @@ Partial Class passwords_Shared_addpasswordlist
     ''' </summary>
     Public Sub ApplyPasswordListColumnSettings(PasswordListID As String, PasswordListTemplateID As String)
 
-        Dim dt As New DataTable
+        Dim dt As DataTable
         If PasswordListTemplateID = "" Then
             dt = Passwordstate.PasswordList.QueryPasswordListColumnSettings(CInt(PasswordListID))
         Else

@@ -8,7 +8,7 @@ Partial Class passwords_Shared_addpasswordlist
 
     Sub QueryPasswordListDetails(PasswordListID As String, PasswordListTemplateID As String)
 
-        Dim dt As DataTable = New DataTable
+        Dim dt As DataTable
 
         If PasswordListTemplateID = "" Then
 
@@ -26,7 +26,7 @@ Partial Class passwords_Shared_addpasswordlist
 
         If dt.Rows.Count = 0 Then
 
-            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name.ToString()
+            HttpContext.Current.Session("FunctionCall") = "Page = " + Page.Request.Url.AbsolutePath + ", Method = " + System.Reflection.MethodBase.GetCurrentMethod().Name
             ' Passing False does not end the response, so the method carries on past this branch
             ' and still sets the image controls below.
             Response.Redirect("/error/recordnotfound.aspx", False)
@@ -165,7 +165,7 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' This width is narrower than the 307 used in ResetPasswordListDetails, where NodeImage is
         ' hidden.
-        ImageComboBox.Width = Convert.ToInt32("285")
+        ImageComboBox.Width = 285
 
         ' The source combo must have a selected item, or reading ImageUrl fails. An empty URL
         ' falls back to the key bullet image.
@@ -351,7 +351,7 @@ Partial Class passwords_Shared_addpasswordlist
         PrivatePasswordList.Checked = False
         PrivatePasswordList.Enabled = True
 
-        ImageComboBox.Width = Convert.ToInt32("307")
+        ImageComboBox.Width = 307
 
         NodeImage.Visible = False
         ImageComboBox.SelectedValue = ""
@@ -407,7 +407,7 @@ Partial Class passwords_Shared_addpasswordlist
     ''' </summary>
     Protected Sub CopyPermissionsTemplate_SelectedIndexChanged(sender As Object, e As RadComboBoxSelectedIndexChangedEventArgs) Handles CopyPermissionsTemplate.SelectedIndexChanged
 
-        If CopyPermissionsTemplate.SelectedValue.ToString() <> "0" Then
+        If CopyPermissionsTemplate.SelectedValue <> "0" Then
             CopyPermissionsPasswordList.Enabled = False
         Else
             CopyPermissionsPasswordList.Enabled = True
@@ -417,7 +417,7 @@ Partial Class passwords_Shared_addpasswordlist
 
     Protected Sub CopyPermissionsPasswordList_SelectedIndexChanged(sender As Object, e As RadComboBoxSelectedIndexChangedEventArgs) Handles CopyPermissionsPasswordList.SelectedIndexChanged
 
-        If CopyPermissionsPasswordList.SelectedValue.ToString() <> "0" Then
+        If CopyPermissionsPasswordList.SelectedValue <> "0" Then
             CopyPermissionsTemplate.Enabled = False
         Else
             CopyPermissionsTemplate.Enabled = True
@@ -429,16 +429,13 @@ Partial Class passwords_Shared_addpasswordlist
 
         Dim js As String = "CancelButtonClicked();"
         ' The "CloseWindow" key stops the script from being registered twice in the same response.
-        ScriptManager.RegisterStartupScript(Me, Me.GetType, "CloseWindow", js.ToString(), True)
+        ScriptManager.RegisterStartupScript(Me, Me.GetType, "CloseWindow", js, True)
 
     End Sub
 
     Protected Sub GenerateNewKeyButton_Click(sender As Object, e As EventArgs) Handles GenerateNewKeyButton.Click
 
-        Dim RandomPassword As String = ""
-        RandomPassword = Passwordstate.RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
-
-        APIKey.Text = RandomPassword
+        APIKey.Text = Passwordstate.RandomPassword.Generate(True, False, 32, 32, False, False, True, False, False, True, "abcdef", False, "", 1, 8, "P", "D", 0, "", False, "")
 
     End Sub
 

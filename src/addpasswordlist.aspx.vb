@@ -373,7 +373,7 @@ Partial Class passwords_Shared_addpasswordlist
                 'do nothing - from Administrator
             Else
                 If Request.QueryString("private") = "false" Then
-                    Dim dtF As New DataTable()
+                    Dim dtF As DataTable
                     If Request.QueryString("NodeID") <> "" Then
                         dtF = Passwordstate.PasswordList.QueryParentFolderPropagatingPermissions(Request.QueryString("NodeID"), True)
                     Else
@@ -403,7 +403,7 @@ Partial Class passwords_Shared_addpasswordlist
                     End If
                     dtF.Dispose()
                 Else
-                    Dim dtF As New DataTable()
+                    Dim dtF As DataTable
                     If Request.QueryString("NodeID") <> "" Then
                         dtF = Passwordstate.PasswordList.QueryParentFolderPropagatingPermissions(Request.QueryString("NodeID"), True)
                     Else
@@ -438,7 +438,6 @@ Partial Class passwords_Shared_addpasswordlist
             ShowActiveDirectoryActions.ToolTip = "This option is only available if the 'Enable Password Resets' option is checked."
 
             If PLHostID <> "0" Then
-                Dim sql As String = ""
                 If Request.QueryString("NodeID") <> "" Then
                     Session("ParentSiteID") = Passwordstate.PasswordList.QueryParentFolderSiteID(Request.QueryString("NodeID"), True)
                 Else
@@ -458,7 +457,7 @@ Partial Class passwords_Shared_addpasswordlist
 
             If PLHostID <> "0" Then
                 'query if the logged in user is a guest of the Folders permissions---------------------------------------------------
-                Dim dt3 As New DataTable
+                Dim dt3 As DataTable
                 Dim foldercheck As String = ""
                 If Request.QueryString("NodeID") <> "" Then
                     dt3 = Passwordstate.PasswordList.CheckPasswordListFolderPermission(Request.QueryString("NodeID"))
