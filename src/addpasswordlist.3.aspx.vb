@@ -87,7 +87,7 @@ Partial Class passwords_Shared_addpasswordlist
     ''' PasswordListID must be numeric text, or CInt throws before anything is saved.
     ''' </summary>
     Sub UpdatePasswordListColumnSettings(ByVal PasswordListID As String)
-        Dim genericField1DropDownOptions As String = ""
+        Dim genericFieldName As String = ""
         Dim genericField1Settings As String
         Dim genericField2Settings As String
         Dim genericField3Settings As String
@@ -108,22 +108,22 @@ Partial Class passwords_Shared_addpasswordlist
         Dim urlColumnSettings As String = URLCheckBox.Checked & ";" & URLRequiredCheckBox.Checked & ";;;;;"
         Dim passwordColumnSettings As String = PasswordCheckBox.Checked & ";" & PasswordRequiredCheckBox.Checked & ";;;;;"
         Dim passwordStrengthColumnSettings As String = PasswordStrengthCheckBox.Checked & ";" & PasswordStrengthRequiredCheckBox.Checked & ";;;;;"
-        Dim expeiryDateColumnSettings As String = ExpiryDateCheckBox.Checked & ";" & ExpiryDateRequiredCheckBox.Checked & ";;;;;"
+        Dim expiryDateColumnSettings As String = ExpiryDateCheckBox.Checked & ";" & ExpiryDateRequiredCheckBox.Checked & ";;;;;"
         Dim notesColumnSettings As String = NotesCheckBox.Checked & ";" & NotesRequiredCheckBox.Checked & ";;;;;"
 
         ' Generic Field 1
         If GenericField1Textbox.Text = "Generic Field 1" Then
             ' This variable is reused by all ten generic-field blocks. Each block sets it before
             ' use, so no value carries over from a previous field.
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField1Textbox.Text
+            genericFieldName = GenericField1Textbox.Text
         End If
 
         ' Segment order is shown, required, label, field type, strength policy, generator, then
         ' the choice values and the encrypt flag appended below. The trailing ';' here opens the
         ' choice-values segment.
-        genericField1Settings = GenericField1CheckBox.Checked & ";" & GenericField1RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField1FieldType.SelectedValue & ";" & GenField1PasswordStrengthPolicy.SelectedValue & ";" & GenField1PasswordGenerator.SelectedValue & ";"
+        genericField1Settings = GenericField1CheckBox.Checked & ";" & GenericField1RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField1FieldType.SelectedValue & ";" & GenField1PasswordStrengthPolicy.SelectedValue & ";" & GenField1PasswordGenerator.SelectedValue & ";"
 
         ' Field type "4" takes its choices from the Select values box and type "5" from the Radio
         ' values box. Every other type leaves the values segment empty, giving "...;;True" or
@@ -163,12 +163,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 2
         If GenericField2Textbox.Text = "Generic Field 2" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField2Textbox.Text
+            genericFieldName = GenericField2Textbox.Text
         End If
 
-        genericField2Settings = GenericField2CheckBox.Checked & ";" & GenericField2RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField2FieldType.SelectedValue & ";" & GenField2PasswordStrengthPolicy.SelectedValue & ";" & GenField2PasswordGenerator.SelectedValue & ";"
+        genericField2Settings = GenericField2CheckBox.Checked & ";" & GenericField2RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField2FieldType.SelectedValue & ";" & GenField2PasswordStrengthPolicy.SelectedValue & ";" & GenField2PasswordGenerator.SelectedValue & ";"
 
         If GenField2FieldType.SelectedValue = "4" Then
             If SelectField2Values.Text <> "" Then
@@ -196,12 +196,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 3
         If GenericField3Textbox.Text = "Generic Field 3" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField3Textbox.Text
+            genericFieldName = GenericField3Textbox.Text
         End If
 
-        genericField3Settings = GenericField3CheckBox.Checked & ";" & GenericField3RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField3FieldType.SelectedValue & ";" & GenField3PasswordStrengthPolicy.SelectedValue & ";" & GenField3PasswordGenerator.SelectedValue & ";"
+        genericField3Settings = GenericField3CheckBox.Checked & ";" & GenericField3RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField3FieldType.SelectedValue & ";" & GenField3PasswordStrengthPolicy.SelectedValue & ";" & GenField3PasswordGenerator.SelectedValue & ";"
 
         If GenField3FieldType.SelectedValue = "4" Then
             If SelectField3Values.Text <> "" Then
@@ -229,12 +229,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 4
         If GenericField4Textbox.Text = "Generic Field 4" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField4Textbox.Text
+            genericFieldName = GenericField4Textbox.Text
         End If
 
-        genericField4Settings = GenericField4CheckBox.Checked & ";" & GenericField4RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField4FieldType.SelectedValue & ";" & GenField4PasswordStrengthPolicy.SelectedValue & ";" & GenField4PasswordGenerator.SelectedValue & ";"
+        genericField4Settings = GenericField4CheckBox.Checked & ";" & GenericField4RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField4FieldType.SelectedValue & ";" & GenField4PasswordStrengthPolicy.SelectedValue & ";" & GenField4PasswordGenerator.SelectedValue & ";"
 
         If GenField4FieldType.SelectedValue = "4" Then
             If SelectField4Values.Text <> "" Then
@@ -262,12 +262,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 5
         If GenericField5Textbox.Text = "Generic Field 5" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField5Textbox.Text
+            genericFieldName = GenericField5Textbox.Text
         End If
 
-        genericField5Settings = GenericField5CheckBox.Checked & ";" & GenericField5RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField5FieldType.SelectedValue & ";" & GenField5PasswordStrengthPolicy.SelectedValue & ";" & GenField5PasswordGenerator.SelectedValue & ";"
+        genericField5Settings = GenericField5CheckBox.Checked & ";" & GenericField5RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField5FieldType.SelectedValue & ";" & GenField5PasswordStrengthPolicy.SelectedValue & ";" & GenField5PasswordGenerator.SelectedValue & ";"
 
         If GenField5FieldType.SelectedValue = "4" Then
             If SelectField5Values.Text <> "" Then
@@ -295,12 +295,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 6
         If GenericField6Textbox.Text = "Generic Field 6" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField6Textbox.Text
+            genericFieldName = GenericField6Textbox.Text
         End If
 
-        genericField6Settings = GenericField6CheckBox.Checked & ";" & GenericField6RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField6FieldType.SelectedValue & ";" & GenField6PasswordStrengthPolicy.SelectedValue & ";" & GenField6PasswordGenerator.SelectedValue & ";"
+        genericField6Settings = GenericField6CheckBox.Checked & ";" & GenericField6RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField6FieldType.SelectedValue & ";" & GenField6PasswordStrengthPolicy.SelectedValue & ";" & GenField6PasswordGenerator.SelectedValue & ";"
 
         If GenField6FieldType.SelectedValue = "4" Then
             If SelectField6Values.Text <> "" Then
@@ -328,12 +328,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 7
         If GenericField7Textbox.Text = "Generic Field 7" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField7Textbox.Text
+            genericFieldName = GenericField7Textbox.Text
         End If
 
-        genericField7Settings = GenericField7CheckBox.Checked & ";" & GenericField7RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField7FieldType.SelectedValue & ";" & GenField7PasswordStrengthPolicy.SelectedValue & ";" & GenField7PasswordGenerator.SelectedValue & ";"
+        genericField7Settings = GenericField7CheckBox.Checked & ";" & GenericField7RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField7FieldType.SelectedValue & ";" & GenField7PasswordStrengthPolicy.SelectedValue & ";" & GenField7PasswordGenerator.SelectedValue & ";"
 
         If GenField7FieldType.SelectedValue = "4" Then
             If SelectField7Values.Text <> "" Then
@@ -361,12 +361,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 8
         If GenericField8Textbox.Text = "Generic Field 8" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField8Textbox.Text
+            genericFieldName = GenericField8Textbox.Text
         End If
 
-        genericField8Settings = GenericField8CheckBox.Checked & ";" & GenericField8RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField8FieldType.SelectedValue & ";" & GenField8PasswordStrengthPolicy.SelectedValue & ";" & GenField8PasswordGenerator.SelectedValue & ";"
+        genericField8Settings = GenericField8CheckBox.Checked & ";" & GenericField8RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField8FieldType.SelectedValue & ";" & GenField8PasswordStrengthPolicy.SelectedValue & ";" & GenField8PasswordGenerator.SelectedValue & ";"
 
         If GenField8FieldType.SelectedValue = "4" Then
             If SelectField8Values.Text <> "" Then
@@ -394,12 +394,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 9
         If GenericField9Textbox.Text = "Generic Field 9" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField9Textbox.Text
+            genericFieldName = GenericField9Textbox.Text
         End If
 
-        genericField9Settings = GenericField9CheckBox.Checked & ";" & GenericField9RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField9FieldType.SelectedValue & ";" & GenField9PasswordStrengthPolicy.SelectedValue & ";" & GenField9PasswordGenerator.SelectedValue & ";"
+        genericField9Settings = GenericField9CheckBox.Checked & ";" & GenericField9RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField9FieldType.SelectedValue & ";" & GenField9PasswordStrengthPolicy.SelectedValue & ";" & GenField9PasswordGenerator.SelectedValue & ";"
 
         If GenField9FieldType.SelectedValue = "4" Then
             If SelectField9Values.Text <> "" Then
@@ -427,12 +427,12 @@ Partial Class passwords_Shared_addpasswordlist
 
         ' Generic Field 10
         If GenericField10Textbox.Text = "Generic Field 10" Then
-            genericField1DropDownOptions = ""
+            genericFieldName = ""
         Else
-            genericField1DropDownOptions = GenericField10Textbox.Text
+            genericFieldName = GenericField10Textbox.Text
         End If
 
-        genericField10Settings = GenericField10CheckBox.Checked & ";" & GenericField10RequiredCheckBox.Checked & ";" & genericField1DropDownOptions & ";" & GenField10FieldType.SelectedValue & ";" & GenField10PasswordStrengthPolicy.SelectedValue & ";" & GenField10PasswordGenerator.SelectedValue & ";"
+        genericField10Settings = GenericField10CheckBox.Checked & ";" & GenericField10RequiredCheckBox.Checked & ";" & genericFieldName & ";" & GenField10FieldType.SelectedValue & ";" & GenField10PasswordStrengthPolicy.SelectedValue & ";" & GenField10PasswordGenerator.SelectedValue & ";"
 
         If GenField10FieldType.SelectedValue = "4" Then
             If SelectField10Values.Text <> "" Then
@@ -461,7 +461,7 @@ Partial Class passwords_Shared_addpasswordlist
         ' Standard columns go first in fixed order (user name, description, account type, URL,
         ' password, password strength, expiry date, notes), followed by generic fields 1 to 10.
         ' Swapping any two arguments stores one column's settings under another.
-        Passwordstate.PasswordList.UpdatePasswordListColumnsSettings(CInt(PasswordListID), userNameColumnSettings, descriptionColumnSettings, accountTypeColumnSettings, urlColumnSettings, passwordColumnSettings, passwordStrengthColumnSettings, expeiryDateColumnSettings, notesColumnSettings, genericField1Settings, genericField2Settings, genericField3Settings, genericField4Settings, genericField5Settings, genericField6Settings, genericField7Settings, genericField8Settings, genericField9Settings, genericField10Settings)
+        Passwordstate.PasswordList.UpdatePasswordListColumnsSettings(CInt(PasswordListID), userNameColumnSettings, descriptionColumnSettings, accountTypeColumnSettings, urlColumnSettings, passwordColumnSettings, passwordStrengthColumnSettings, expiryDateColumnSettings, notesColumnSettings, genericField1Settings, genericField2Settings, genericField3Settings, genericField4Settings, genericField5Settings, genericField6Settings, genericField7Settings, genericField8Settings, genericField9Settings, genericField10Settings)
 
     End Sub
 

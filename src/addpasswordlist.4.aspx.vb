@@ -49,12 +49,12 @@ Partial Public Class passwords_Shared_addpasswordlist
             Me.Password.Text = ""
         End If
 
-        Dim ExpiryDateWarningTime As String = AG_HourRadComboBox.SelectedValue & ":" & AG_MinuteRadComboBox.SelectedValue
+        Dim PasswordResetSchedule As String = AG_HourRadComboBox.SelectedValue & ":" & AG_MinuteRadComboBox.SelectedValue
 
         APIFeatures = API_RetrievePasswords.Checked & ":" & API_UpdatePasswords.Checked & ":" & API_AddPasswords.Checked & ":" & API_RetrieveHistory.Checked & ":" & API_ReturnBlankPasswords.Checked & ":" & API_ReturnBlankPasswordsGenericFields.Checked
 
         ' Save the Password List
-        PasswordListID = Passwordstate.PasswordList.AddPasswordList(Me.PasswordList.Text, Me.Description.Text, ImageComboBox.SelectedValue, Left(RadEditor1.Content, 8000), AllowExport.Checked, TimeBasedAccessRequired.Checked, HandshakeApprovalRequired.Checked, PrivatePasswordList, CType(PasswordStrengthComboBox.SelectedValue, Integer), PasswordGeneratorComboBox.SelectedValue, CodePage.SelectedValue, PreventPasswordReuse, AuthenticationType.SelectedValue, Me.AuthenticationPerSession.Checked, Me.Password.Text, PreventExpiryDateModification.Checked, CInt(Me.SetExpiryDate.Text), CInt(Me.ResetExpiryDate.Text), PreventDragDrop.Checked, PreventBadPasswordUse.Checked, ProvideAccessReason.Checked, ShowActiveDirectoryActions.Checked, EnablePasswordResetSchedule.Checked, ExpiryDateWarningTime, CType(AddDaysToExpiryDate.Text, Integer), APIKey.Text, APIFeatures, PasswordResetEnabled.Checked, ForcePasswordGenerator.Checked, HidePasswords.Checked, ShowGuide.Checked, APIAllowedIPs, CStr(Session("ParentSiteID")))
+        PasswordListID = Passwordstate.PasswordList.AddPasswordList(Me.PasswordList.Text, Me.Description.Text, ImageComboBox.SelectedValue, Left(RadEditor1.Content, 8000), AllowExport.Checked, TimeBasedAccessRequired.Checked, HandshakeApprovalRequired.Checked, PrivatePasswordList, CType(PasswordStrengthComboBox.SelectedValue, Integer), PasswordGeneratorComboBox.SelectedValue, CodePage.SelectedValue, PreventPasswordReuse, AuthenticationType.SelectedValue, Me.AuthenticationPerSession.Checked, Me.Password.Text, PreventExpiryDateModification.Checked, CInt(Me.SetExpiryDate.Text), CInt(Me.ResetExpiryDate.Text), PreventDragDrop.Checked, PreventBadPasswordUse.Checked, ProvideAccessReason.Checked, ShowActiveDirectoryActions.Checked, EnablePasswordResetSchedule.Checked, PasswordResetSchedule, CType(AddDaysToExpiryDate.Text, Integer), APIKey.Text, APIFeatures, PasswordResetEnabled.Checked, ForcePasswordGenerator.Checked, HidePasswords.Checked, ShowGuide.Checked, APIAllowedIPs, CStr(Session("ParentSiteID")))
 
         ' Update Password List Views
         If PasswordListID <> 0 Then

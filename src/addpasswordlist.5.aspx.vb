@@ -23,7 +23,7 @@ Partial Class passwords_Shared_addpasswordlist
             dt = Passwordstate.PasswordListTemplate.QueryPasswordListTemplateColumnSettings(CInt(PasswordListTemplateID))
         End If
 
-        Dim ColumnDisplayedValues As String()
+        Dim ColumnDisplayedUserNames As String()
         Dim ColumnDisplayedDescriptions As String()
         Dim ColumnDisplayedAccountTypes As String()
         Dim ColumnDisplayedURLs As String()
@@ -55,7 +55,7 @@ Partial Class passwords_Shared_addpasswordlist
                 ' use only parts 0 and 1. Split keeps empty entries, so "True;False;Account
                 ' ID;3;2;1;;False" gives eight parts with part 6 empty. A semicolon inside a label
                 ' or an option list shifts every later part by one position.
-                ColumnDisplayedValues = row("UserName_Settings").Split(New Char() {";"c})
+                ColumnDisplayedUserNames = row("UserName_Settings").Split(New Char() {";"c})
                 ColumnDisplayedDescriptions = row("Description_Settings").Split(New Char() {";"c})
                 ColumnDisplayedAccountTypes = row("AccountType_Settings").Split(New Char() {";"c})
                 ColumnDisplayedURLs = row("URL_Settings").Split(New Char() {";"c})
@@ -78,8 +78,8 @@ Partial Class passwords_Shared_addpasswordlist
                 ' case convert, and so does numeric text such as "1" or "0". Any other text throws
                 ' InvalidCastException. A record with fewer than two parts throws
                 ' IndexOutOfRangeException on the required flag.
-                UserNameCheckBox.Checked = ColumnDisplayedValues(0)
-                UserNameRequiredCheckBox.Checked = ColumnDisplayedValues(1)
+                UserNameCheckBox.Checked = ColumnDisplayedUserNames(0)
+                UserNameRequiredCheckBox.Checked = ColumnDisplayedUserNames(1)
 
                 DescriptionCheckBox.Checked = ColumnDisplayedDescriptions(0)
                 DescriptionRequiredCheckBox.Checked = ColumnDisplayedDescriptions(1)

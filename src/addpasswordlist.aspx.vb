@@ -478,9 +478,9 @@ Partial Class passwords_Shared_addpasswordlist
                     Response.Redirect("/error/parentfolderpermissions.aspx?Permissions=" & applytext & "")
                 End If
                 Dim CreatePLParentAccess As Object = Session("CreatePLParentAccess")
-                Dim VGAAccessBothArray As String() = CreatePLParentAccess.Split(New Char() {":"c})
-                Dim PLParentAccessAdd As String = VGAAccessBothArray(0)
-                Dim PLParentAccessManage As String = VGAAccessBothArray(1)
+                Dim PLParentAccessArray As String() = CreatePLParentAccess.Split(New Char() {":"c})
+                Dim PLParentAccessAdd As String = PLParentAccessArray(0)
+                Dim PLParentAccessManage As String = PLParentAccessArray(1)
                 If foldercheck = "V" And PLParentAccessAdd = "False" Then
                     applytext = "View"
                     Response.Redirect("/error/parentfolderpermissions.aspx?Permissions=" & applytext & "")
