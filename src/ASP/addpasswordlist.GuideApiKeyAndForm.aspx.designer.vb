@@ -10,8 +10,8 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
     Private Function __BuildControlRadEditor1() As Telerik.Web.UI.RadEditor
         Dim __ctrl As Telerik.Web.UI.RadEditor = New Telerik.Web.UI.RadEditor()
         Me.RadEditor1 = __ctrl
-        CType(__ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Control).ID = "RadEditor1"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RadEditor1"
         __ctrl.Skin = "Metro"
         __ctrl.Height = New Unit(480.0R, UnitType.Pixel)
         __ctrl.AutoResizeHeight = False
@@ -20,7 +20,7 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
         __ctrl.ToolsFile = "~/App_Data/RadEditorToolbarBasic.xml"
         __ctrl.ToolbarMode = Telerik.Web.UI.EditorToolbarMode.Floating
         __ctrl.EnableResize = False
-        CType(__ctrl, Telerik.Web.UI.RadWebControl).BorderStyle = BorderStyle.None
+        __ctrl.BorderStyle = BorderStyle.None
         __ctrl.StripFormattingOnPaste = Telerik.Web.UI.EditorStripFormattingOptions.AllExceptNewLines
         Me.__BuildControl__control412(__ctrl.CssFiles)
         Return __ctrl
@@ -30,8 +30,8 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
     Private Function __BuildControlGuidePage() As Telerik.Web.UI.RadPageView
         Dim __ctrl As Telerik.Web.UI.RadPageView = New Telerik.Web.UI.RadPageView()
         Me.GuidePage = __ctrl
-        CType(__ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Control).ID = "GuidePage"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "GuidePage"
         Dim __ctrl1 As Telerik.Web.UI.RadEditor
         Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                            "))
@@ -149,8 +149,8 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
     Private Function __BuildControlAPIKeyPage() As Telerik.Web.UI.RadPageView
         Dim __ctrl As Telerik.Web.UI.RadPageView = New Telerik.Web.UI.RadPageView()
         Me.APIKeyPage = __ctrl
-        CType(__ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Control).ID = "APIKeyPage"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "APIKeyPage"
         Dim __ctrl1 As Label
         Dim __ctrl2, __ctrl3 As TextBox
         Dim __ctrl4 As LinkButton
@@ -194,10 +194,10 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
     Private Function __BuildControlRadMultiPage1() As Telerik.Web.UI.RadMultiPage
         Dim __ctrl As Telerik.Web.UI.RadMultiPage = New Telerik.Web.UI.RadMultiPage()
         Me.RadMultiPage1 = __ctrl
-        CType(__ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Control).ID = "RadMultiPage1"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "RadMultiPage1"
         __ctrl.SelectedIndex = 0
-        CType(__ctrl, Telerik.Web.UI.RadWebControl).CssClass = "multiPage"
+        __ctrl.CssClass = "multiPage"
         Dim __ctrl1, __ctrl2, __ctrl3, __ctrl4 As Telerik.Web.UI.RadPageView
         Dim __parser As IParserAccessor = CType(__ctrl, IParserAccessor)
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & vbCrLf & "                    <!-- Beginning of Password List Details Tab -->" & vbCrLf & vbCrLf & "                        "))
@@ -366,8 +366,8 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
     Private Function __BuildControlMainPanel() As Telerik.Web.UI.RadAjaxPanel
         Dim __ctrl As Telerik.Web.UI.RadAjaxPanel = New Telerik.Web.UI.RadAjaxPanel()
         Me.MainPanel = __ctrl
-        CType(__ctrl, Control).ApplyStyleSheetSkin(Me)
-        CType(__ctrl, Control).ID = "MainPanel"
+        __ctrl.ApplyStyleSheetSkin(Me)
+        __ctrl.ID = "MainPanel"
         Dim __ctrl1 As Global.System.Web.UI.WebControls.Image
         Dim __ctrl2 As CheckBox
         Dim __ctrl3 As TextBox
@@ -379,9 +379,9 @@ Partial Public Class passwords_shared_addpasswordlist_aspx
         Dim __ctrl15 As Telerik.Web.UI.RadMultiPage
         Dim __ctrl16, __ctrl17, __ctrl18 As LinkButton
         Dim __parser As IParserAccessor
-        CType(__ctrl, WebControl).Width = New Unit(100.0R, UnitType.Percentage)
-        CType(__ctrl, WebControl).Height = New Unit(100.0R, UnitType.Percentage)
-        CType(__ctrl, WebControl).CssClass = "mainPanel"
+        __ctrl.Width = New Unit(100.0R, UnitType.Percentage)
+        __ctrl.Height = New Unit(100.0R, UnitType.Percentage)
+        __ctrl.CssClass = "mainPanel"
         __parser = CType(__ctrl, IParserAccessor)
         __parser.AddParsedSubObject(New LiteralControl(vbCrLf & "        <div id=""innerPageContainer"" class=""innerPageContainer"" style=""overflow: visible;"">" & vbCrLf & "            <div id=""paddingContainer"" class=""paddingContainer"">" & vbCrLf & "         <div class=""title"">"))
         __ctrl1 = Me.__BuildControlImage2()
